@@ -1,0 +1,26 @@
+Option Strict On
+Option Explicit On
+
+
+Namespace My
+
+    'REMARQUE : ce fichier est généré automatiquement ; ne le modifiez pas directement. Pour
+    ' apporter des modifications, utilisez les propriétés du projet (onglet Application).
+    Partial Friend Class MyApplication
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Public Sub New()
+            MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+            Me.IsSingleInstance = False
+            Me.EnableVisualStyles = True
+            ' MySettings.AutoSaveSettings saves My.Settings on Shutdown only while this is on.
+            Me.SaveMySettingsOnExit = True
+            Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.Loto_associatif.Main
+        End Sub
+    End Class
+End Namespace

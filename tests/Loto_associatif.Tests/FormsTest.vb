@@ -1,0 +1,47 @@
+Imports System.Reflection
+
+''' <summary>
+''' Each test starts from the default settings and new default instances of the forms, as at a first
+''' start of the program, and drives the forms as a user does.
+''' </summary>
+Public MustInherit Class FormsTest
+    Implements IDisposable
+
+    ''' <summary>My.Forms of the program, whose default instances the forms use to reach each other.</summary>
+    Private Shared ReadOnly MyForms As Object = GetType(Main).Assembly.GetType("Loto_associatif.My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+
+    Protected ReadOnly Property Principal As Main
+        Get
+            Return MyForms.Main
+        End Get
+    End Property
+
+    Protected ReadOnly Property Param As Frm_Param
+        Get
+            Return MyForms.Frm_Param
+        End Get
+    End Property
+
+    ''' <summary>My.Settings of the program.</summary>
+    Friend Shared ReadOnly Settings As Global.Loto_associatif.My.MySettings = Global.Loto_associatif.My.MySettings.Default
+
+    Protected Sub New()
+        Settings.Reset()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        MyForms.Main = Nothing
+        MyForms.Frm_Param = Nothing
+        MyForms.Sponsors = Nothing
+    End Sub
+
+    ''' <summary>Raises Click on a control or menu item, as a mouse click does.</summary>
+    Protected Shared Sub Clic(ByVal element As Object)
+        element.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(element, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>The plain colour of a placeholder image, which tells the images apart.</summary>
+    Protected Shared Function Teinte(ByVal image As Image) As Integer
+        Return CType(image, Bitmap).GetPixel(0, 0).ToArgb()
+    End Function
+End Class
