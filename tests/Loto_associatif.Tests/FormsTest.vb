@@ -22,6 +22,12 @@ Public MustInherit Class FormsTest
         End Get
     End Property
 
+    Protected ReadOnly Property Partenaires As Sponsors
+        Get
+            Return MyForms.Sponsors
+        End Get
+    End Property
+
     ''' <summary>My.Settings of the program.</summary>
     Friend Shared ReadOnly Settings As Global.Loto_associatif.My.MySettings = Global.Loto_associatif.My.MySettings.Default
 
@@ -35,9 +41,14 @@ Public MustInherit Class FormsTest
         MyForms.Sponsors = Nothing
     End Sub
 
+    ''' <summary>Raises an event of a control, form or dialog, as the user's action does.</summary>
+    Protected Shared Sub Declencher(ByVal element As Object, ByVal evenement As String)
+        element.GetType().GetMethod("On" & evenement, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(element, New Object() {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Raises Click on a control or menu item, as a mouse click does.</summary>
     Protected Shared Sub Clic(ByVal element As Object)
-        element.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(element, New Object() {EventArgs.Empty})
+        Declencher(element, "Click")
     End Sub
 
     ''' <summary>The plain colour of a placeholder image, which tells the images apart.</summary>
