@@ -71,6 +71,11 @@ Public Class Frm_Param
         Main.LBL_AFFICH.ForeColor = CD1.Color
     End Sub
 
+    Private Sub BT_fondaffichage_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_fondaffichage.Click
+        CD1.ShowDialog()
+        Main.LBL_AFFICH.BackColor = CD1.Color
+    End Sub
+
     ''Partie couleurs contrats
     Private Sub BT_defcarton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_defcarton.Click
         Main.LBL_CARTON.BackColor = Color.Transparent
@@ -723,7 +728,7 @@ Public Class Frm_Param
         End Select
     End Sub
     Private Sub FontDialog2_Apply(ByVal sender As Object, ByVal e As System.EventArgs) Handles FontDialog2.Apply
-
+        Main.LBL_AFFICH.Font = FontDialog2.Font
     End Sub
 
     ''' <summary>
