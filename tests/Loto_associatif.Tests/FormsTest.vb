@@ -28,11 +28,29 @@ Public MustInherit Class FormsTest
         End Get
     End Property
 
+    ''' <summary>
+    ''' The folder where Mono keeps the tests' saved settings, set before the settings are first
+    ''' read, and emptied before each test so that none has saved settings.
+    ''' </summary>
+    Private Shared ReadOnly Dossier As String = Reglages()
+
+    Private Shared Function Reglages() As String
+        Dim chemin = IO.Path.Combine(IO.Path.GetTempPath(), "Loto_associatif.Tests")
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", chemin)
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", chemin)
+        Return chemin
+    End Function
+
     ''' <summary>My.Settings of the program.</summary>
-    Friend Shared ReadOnly Settings As Global.Loto_associatif.My.MySettings = Global.Loto_associatif.My.MySettings.Default
+    Friend Shared ReadOnly Property Settings As Global.Loto_associatif.My.MySettings
+        Get
+            Return Global.Loto_associatif.My.MySettings.Default
+        End Get
+    End Property
 
     Protected Sub New()
-        Settings.Reset()
+        If IO.Directory.Exists(Dossier) Then IO.Directory.Delete(Dossier, True)
+        Settings.Reload()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -98,6 +98,8 @@ Public Class ParamTests
         Settings.Reload()
         Assert.Equal("Club", Settings.Nom)
         Assert.True(Settings.pleinecr)
+        Assert.True(Settings.contrat1)
+        Assert.Equal(Color.Red, Settings.affich1)
     End Sub
 
     <Fact>
