@@ -83,7 +83,6 @@ Partial Class Main
         Me.LBLNom.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.LBLNom.BackColor = System.Drawing.Color.Transparent
-        Me.LBLNom.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "Nom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.LBLNom.DataBindings.Add(New System.Windows.Forms.Binding("Font", My.MySettings.Default, "FontNom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.LBLNom.DataBindings.Add(New System.Windows.Forms.Binding("ForeColor", My.MySettings.Default, "ColorNom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.LBLNom.Font = My.MySettings.Default.FontNom
@@ -99,7 +98,6 @@ Partial Class Main
         Me.LBLNom2.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.LBLNom2.BackColor = System.Drawing.Color.Transparent
-        Me.LBLNom2.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "Nom2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.LBLNom2.DataBindings.Add(New System.Windows.Forms.Binding("Font", My.MySettings.Default, "FontNom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.LBLNom2.DataBindings.Add(New System.Windows.Forms.Binding("ForeColor", My.MySettings.Default, "ColorNom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.LBLNom2.Font = My.MySettings.Default.FontNom
@@ -115,7 +113,6 @@ Partial Class Main
         Me.LBLNom3.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.LBLNom3.BackColor = System.Drawing.Color.Transparent
-        Me.LBLNom3.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "Nom3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.LBLNom3.DataBindings.Add(New System.Windows.Forms.Binding("Font", My.MySettings.Default, "FontNom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.LBLNom3.DataBindings.Add(New System.Windows.Forms.Binding("ForeColor", My.MySettings.Default, "ColorNom", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.LBLNom3.Font = My.MySettings.Default.FontNom

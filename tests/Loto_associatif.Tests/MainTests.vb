@@ -160,8 +160,16 @@ Public Class MainTests
     End Sub
 
     <Fact>
-    Sub Main_opens_with_the_saved_looks()
+    Sub Main_opens_full_screen_when_saved()
+        ' Not shown: without a window manager the display keeps the state it had.
         Settings.pleinecr = True
+        Declencher(Principal, "Load")
+        Assert.Equal(FormWindowState.Maximized, Principal.WindowState)
+        Assert.True(Principal.TSM_Fenetre.Checked)
+    End Sub
+
+    <Fact>
+    Sub Main_opens_with_the_saved_looks()
         Settings.ligne = False
         Settings.quine = True
         Settings.tableau1 = Color.Navy
@@ -176,9 +184,7 @@ Public Class MainTests
         Settings.FontNom = New Font(FontFamily.GenericSansSerif, 16)
         Settings.ColorNom = Color.Purple
         Settings.affich3 = "E"
-        Declencher(Principal, "Load")
-        Assert.Equal(FormWindowState.Maximized, Principal.WindowState)
-        Assert.True(Principal.TSM_Fenetre.Checked)
+        Principal.Show()
         Assert.Equal("Quine", Principal.TSM_Unelign.Text)
         Assert.Equal("Double quine", Principal.TSM_Deuxlign.Text)
         Assert.Equal("Quine", Principal.LBL_CARTON.Text)
@@ -189,6 +195,7 @@ Public Class MainTests
         Assert.Equal(Color.Pink, Principal.LBL_CARTON.BackColor)
         Assert.Equal(Color.Green, Principal.LBL_CARTON.ForeColor)
         Assert.Equal({"Club", "des", "Amis"}, {Principal.LBLNom.Text, Principal.LBLNom2.Text, Principal.LBLNom3.Text})
+        Assert.Equal({"Club", "des", "Amis"}, {Settings.Nom, Settings.Nom2, Settings.Nom3})
         For Each nom In {Principal.LBLNom, Principal.LBLNom2, Principal.LBLNom3}
             Assert.Equal(16, nom.Font.Size)
             Assert.Equal(Color.Purple, nom.ForeColor)
