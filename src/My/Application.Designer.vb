@@ -4,8 +4,6 @@ Option Explicit On
 
 Namespace My
 
-    'REMARQUE : ce fichier est généré automatiquement ; ne le modifiez pas directement. Pour
-    ' apporter des modifications, utilisez les propriétés du projet (onglet Application).
     Partial Friend Class MyApplication
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
