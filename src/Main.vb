@@ -64,10 +64,11 @@ Public Class Main
     Public Sub RAZ()
         Dim manuel As Boolean = My.Settings.manu1
         Dim boule As Image = Image_Code(If(manuel, My.Settings.boul1, My.Settings.boul3))
+        Dim chiffres As Color = If(manuel, My.Settings.colortext1, My.Settings.colortextauto)
         LBL_AFFICH.Text = ""
         For Each cellule As System.Windows.Forms.Label In Label
             cellule.BackgroundImage = boule
-            cellule.ForeColor = If(manuel, My.Settings.colortext1, My.Settings.colortextauto)
+            cellule.ForeColor = chiffres
             cellule.Visible = manuel
         Next
         PNL_TIR.Visible = Not manuel
