@@ -67,12 +67,12 @@ Public Class Frm_Param
 
     Private Sub BT_textaffichage_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_textaffichage.Click
         ' CD1 is shared by every colour button and keeps the last colour picked.
-        CD1.ShowDialog()
+        If CD1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         Main.LBL_AFFICH.ForeColor = CD1.Color
     End Sub
 
     Private Sub BT_fondaffichage_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_fondaffichage.Click
-        CD1.ShowDialog()
+        If CD1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         Main.LBL_AFFICH.BackColor = CD1.Color
     End Sub
 
@@ -82,17 +82,17 @@ Public Class Frm_Param
     End Sub
 
     Private Sub BT_textcarton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_textcarton.Click
-        CD1.ShowDialog()
+        If CD1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         Main.LBL_CARTON.ForeColor = CD1.Color
     End Sub
 
     Private Sub BT_fondcarton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_fondcarton.Click
-        CD1.ShowDialog()
+        If CD1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         Main.LBL_CARTON.BackColor = CD1.Color
     End Sub
     ''Partie Page arrière plan
     Private Sub BT_fondtableau_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_fondtableau.Click
-        CD1.ShowDialog()
+        If CD1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         Main.BackColor = CD1.Color
     End Sub
 
@@ -515,7 +515,7 @@ Public Class Frm_Param
     End Sub
 
     Private Sub BT_colortext1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_colortext1.Click
-        CD1.ShowDialog()
+        If CD1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         LBL_colortext1.ForeColor = CD1.Color
         If RB_MANU.Checked = True Then
             ' Late-bound ForeColor on each element of Main.Label, so every element must expose
@@ -529,12 +529,12 @@ Public Class Frm_Param
 
 
     Private Sub BT_colortext2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_colortext2.Click
-        CD1.ShowDialog()
+        If CD1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         LBL_colortext2.ForeColor = CD1.Color
     End Sub
 
     Private Sub BT_colortextauto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_colortextauto.Click
-        CD1.ShowDialog()
+        If CD1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         LBL_colortextauto.ForeColor = CD1.Color
         If RB_AUTO.Checked = True Then
             ' Same as manual colour 1, but applied to Main only while automatic draw is selected.
@@ -545,7 +545,7 @@ Public Class Frm_Param
     End Sub
 
     Private Sub BT_colortextbouton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_colortextbouton.Click
-        CD1.ShowDialog()
+        If CD1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         LBL_colortextbouton.ForeColor = CD1.Color
     End Sub
 
@@ -588,13 +588,13 @@ Public Class Frm_Param
     Private Sub PNL_Font_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PNL_Font.Click
         ' FontDialog1 limits the size to 12 to 22 points. Through the FontNom binding the font set
         ' on TextNom also reaches TextNom2 and TextNom3.
-        FontDialog1.ShowDialog()
+        If FontDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         TextNom.Font = FontDialog1.Font
         Main.LBLNom.Font = FontDialog1.Font
     End Sub
 
     Private Sub PNL_Color_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PNL_Color.Click
-        CD1.ShowDialog()
+        If CD1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         TextNom.ForeColor = CD1.Color
         Main.LBLNom.ForeColor = CD1.Color
     End Sub
@@ -669,7 +669,7 @@ Public Class Frm_Param
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        CD1.ShowDialog()
+        If CD1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         Sponsors.BackColor = CD1.Color
         ' The swatch label is bound to Colorsponsors, which is how this background colour gets
         ' saved.
@@ -683,7 +683,7 @@ Public Class Frm_Param
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        CD1.ShowDialog()
+        If CD1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         ' Only TextBoxes placed directly on the Sponsors form are recoloured. TextBoxes inside
         ' containers on that form are not reached.
         For Each obj As Control In Sponsors.Controls
@@ -697,7 +697,7 @@ Public Class Frm_Param
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        CD1.ShowDialog()
+        If CD1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         For Each obj As Control In Sponsors.Controls
             If TypeOf obj Is System.Windows.Forms.TextBox Then
                 obj.ForeColor = CD1.Color
@@ -736,7 +736,7 @@ Public Class Frm_Param
     ''' Main.LBL_AFFICH.
     ''' </summary>
     Private Sub BT_tailleaffichage_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_tailleaffichage.Click
-        FontDialog2.ShowDialog()
+        If FontDialog2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         Main.LBL_AFFICH.Font = FontDialog2.Font
     End Sub
 

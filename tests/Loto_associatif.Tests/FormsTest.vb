@@ -60,8 +60,22 @@ Public MustInherit Class FormsTest
     End Sub
 
     ''' <summary>Raises an event of a control, form or dialog, as the user's action does.</summary>
-    Protected Shared Sub Declencher(ByVal element As Object, ByVal evenement As String)
-        element.GetType().GetMethod("On" & evenement, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(element, New Object() {EventArgs.Empty})
+    Protected Shared Sub Declencher(ByVal element As Object, ByVal evenement As String, Optional ByVal arguments As EventArgs = Nothing)
+        element.GetType().GetMethod("On" & evenement, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(element, New Object() {If(arguments, EventArgs.Empty)})
+    End Sub
+
+    ''' <summary>Does the action that opens a modal dialog, and closes that dialog with the given answer.</summary>
+    Protected Shared Sub Repondre(ByVal reponse As DialogResult, ByVal action As Action)
+        Dim minuterie As New Timer With {.Interval = 200}
+        AddHandler minuterie.Tick, Sub()
+                                       Dim dialogue = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
+                                       If dialogue Is Nothing Then Return
+                                       minuterie.Stop()
+                                       dialogue.DialogResult = reponse
+                                   End Sub
+        minuterie.Start()
+        action()
+        minuterie.Dispose()
     End Sub
 
     ''' <summary>Raises Click on a control or menu item, as a mouse click does.</summary>

@@ -112,6 +112,25 @@ Public Class ParamTests
     End Sub
 
     <Fact>
+    Sub Colour_and_font_dialogs_apply_the_choice_and_cancel_changes_nothing()
+        Principal.Show()
+        Param.Show()
+        Param.CD1.Color = Color.Red
+        Repondre(DialogResult.OK, Sub() Clic(Param.BT_fondtableau))
+        Assert.Equal(Color.Red, Principal.BackColor)
+        Param.CD1.Color = Color.Blue
+        Repondre(DialogResult.Cancel, Sub() Clic(Param.BT_fondtableau))
+        Assert.Equal(Color.Red, Principal.BackColor)
+        Assert.Equal(Color.Red, Settings.tableau1)
+
+        Dim avant = Principal.LBLNom.Font
+        Param.FontDialog1.Font = New Font("DejaVu Sans", 12, FontStyle.Italic)
+        Repondre(DialogResult.Cancel, Sub() Clic(Param.PNL_Font))
+        Assert.Equal(avant, Principal.LBLNom.Font)
+        Assert.Equal(avant, Settings.FontNom)
+    End Sub
+
+    <Fact>
     Sub Thank_you_text_becomes_the_sponsors_caption()
         Param.Show()
         Param.TextBox1.Text = "Merci !"
