@@ -160,6 +160,7 @@ Public Class Frm_Param
         Select Case Me.AccessibleName
             Case 1
                 If PNL_manu1.Text = "A" Then
+                    Panboules.Visible = False
                     Exit Sub
                 Else PNL_manu1.Text = "A"
                     PNL_manu1.BackgroundImage = bleue
@@ -167,6 +168,7 @@ Public Class Frm_Param
 
             Case 2
                 If PNL_manu2.Text = "A" Then
+                    Panboules.Visible = False
                     Exit Sub
                 Else PNL_manu2.Text = "A"
                     PNL_manu2.BackgroundImage = bleue
