@@ -57,6 +57,10 @@ Public Class Frm_Param
             RadioButton1.ForeColor = Color.Black
             RadioButton1.BackColor = Color.Beige
         End If
+        ''Aperçus des choix enregistrés
+        For Each apercu As Panel In {PNL_manu1, PNL_manu2, PNL_auto, PNL_boule_affich, PNL_bouton}
+            If apercu.Text <> "" Then apercu.BackgroundImage = Main.Image_Code(apercu.Text)
+        Next
     End Sub
     ''Partie affichage numéro sorti
     Private Sub BT_defaffichage_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_defaffichage.Click

@@ -201,6 +201,9 @@ Public Class MainTests
             Assert.Equal(Color.Purple, nom.ForeColor)
         Next
         Assert.Equal(Teinte(Images.yellow_sphere), Teinte(Principal.PanelAffich.BackgroundImage))
+        Param.Show()
+        Clic(Param.BT_APPLIQUER)
+        Assert.Equal(Teinte(Images.yellow_sphere), Teinte(Principal.PanelAffich.BackgroundImage))
     End Sub
 
     <Fact>
