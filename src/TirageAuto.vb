@@ -20,15 +20,14 @@ Module TirageAuto
             End If
         Loop
         For Each element In numeros
-            Retour = element
-            Main.txtGrille.Text += Retour & vbCrLf
+            Main.txtGrille.Text += element & vbCrLf
         Next
-        Main.txtGrille.refresh()
+        Main.txtGrille.Refresh()
 
     End Sub
 
     Public Sub TIR()
-        Dim L() As String
+        Dim lignes() As String
 
         ' This is tested before incrementing, so the call after the ninetieth number hides the
         ' counter.
@@ -37,13 +36,12 @@ Module TirageAuto
             Main.PNL_TIR.Visible = False
         End If
 
-        Dim x As Integer
-        x = CStr(Val(Main.LBL_TIR.Text) + 1)
+        Dim rang As Integer
+        rang = Val(Main.LBL_TIR.Text) + 1
         Main.LBL_TIR.Text = Val(Main.LBL_TIR.Text) + 1
-        Main.LBL_TIR.Text = Main.LBL_TIR.Text
-        L = Split(Main.txtGrille.Text, vbCrLf)
+        lignes = Split(Main.txtGrille.Text, vbCrLf)
 
-        Main.LBL_AFFICH.Text = L(x - 1)
+        Main.LBL_AFFICH.Text = lignes(rang - 1)
 
     End Sub
 
