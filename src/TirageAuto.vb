@@ -38,7 +38,7 @@ Module TirageAuto
 
         Dim rang As Integer
         rang = Val(Main.LBL_TIR.Text) + 1
-        Main.LBL_TIR.Text = Val(Main.LBL_TIR.Text) + 1
+        Main.LBL_TIR.Text = rang
         lignes = Split(Main.txtGrille.Text, vbCrLf)
 
         Main.LBL_AFFICH.Text = lignes(rang - 1)
