@@ -595,8 +595,8 @@ Public Class Frm_Param
         ' FontDialog1 limits the size to 12 to 22 points. Through the FontNom binding the font set
         ' on TextNom also reaches TextNom2 and TextNom3.
         If FontDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
-        TextNom.Font = FontDialog1.Font
-        Main.LBLNom.Font = FontDialog1.Font
+        TextNom.Font = FontDialog1.Font.Clone()
+        Main.LBLNom.Font = FontDialog1.Font.Clone()
     End Sub
 
     Private Sub PNL_Color_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PNL_Color.Click
@@ -734,7 +734,7 @@ Public Class Frm_Param
         End Select
     End Sub
     Private Sub FontDialog2_Apply(ByVal sender As Object, ByVal e As System.EventArgs) Handles FontDialog2.Apply
-        Main.LBL_AFFICH.Font = FontDialog2.Font
+        Main.LBL_AFFICH.Font = FontDialog2.Font.Clone()
     End Sub
 
     ''' <summary>
@@ -743,7 +743,7 @@ Public Class Frm_Param
     ''' </summary>
     Private Sub BT_tailleaffichage_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BT_tailleaffichage.Click
         If FontDialog2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
-        Main.LBL_AFFICH.Font = FontDialog2.Font
+        Main.LBL_AFFICH.Font = FontDialog2.Font.Clone()
     End Sub
 
 

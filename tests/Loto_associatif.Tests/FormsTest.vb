@@ -64,13 +64,17 @@ Public MustInherit Class FormsTest
         element.GetType().GetMethod("On" & evenement, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(element, New Object() {If(arguments, EventArgs.Empty)})
     End Sub
 
-    ''' <summary>Does the action that opens a modal dialog, and closes that dialog with the given answer.</summary>
-    Protected Shared Sub Repondre(ByVal reponse As DialogResult, ByVal action As Action)
+    ''' <summary>
+    ''' Does the action that opens a modal dialog, makes the given choice in it, and closes that
+    ''' dialog with the given answer.
+    ''' </summary>
+    Protected Shared Sub Repondre(ByVal reponse As DialogResult, ByVal action As Action, Optional ByVal choix As Action(Of Form) = Nothing)
         Dim minuterie As New Timer With {.Interval = 200}
         AddHandler minuterie.Tick, Sub()
                                        Dim dialogue = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
                                        If dialogue Is Nothing Then Return
                                        minuterie.Stop()
+                                       If choix IsNot Nothing Then choix(dialogue)
                                        dialogue.DialogResult = reponse
                                    End Sub
         minuterie.Start()
